@@ -137,8 +137,6 @@ Partial Public Class Form1
         'Browsing
         'Smooth Scrolling
         Try
-            ' The Cache key is read after the Main values in the same Try. A missing Cache key
-            ' therefore also sends every browsing box to Unchecked.
             regkey = Registry.CurrentUser.OpenSubKey("Software\Policies\Microsoft\Internet Explorer\Main", True)
             integersettings(1) = regkey.GetValue("SmoothScroll")
             ' A DWORD value stored into a String becomes its digits, such as "1". Only the exact
@@ -149,10 +147,6 @@ Partial Public Class Form1
             textsettings(4) = regkey.GetValue("Display Inline Videos")
             textsettings(5) = regkey.GetValue("Display Inline Images")
             textsettings(6) = regkey.GetValue("Enable AutoImageResize")
-
-            'Cache
-            regkey = Registry.CurrentUser.OpenSubKey("Software\Policies\Microsoft\Windows\CurrentVersion\Internet Settings\Cache", True)
-            integersettings(2) = regkey.GetValue("Persistent")
 
             'Check Smooth Scrolling box
             If integersettings(1) = 0 Then
@@ -477,8 +471,6 @@ Partial Public Class Form1
             tbsettings(2) = regkey.GetValue("NoNavBar")
             regkey = Registry.CurrentUser.OpenSubKey("Software\Policies\Microsoft\Internet Explorer\Activities", True)
             tbsettings(3) = regkey.GetValue("NoActivities")
-            regkey = Registry.CurrentUser.OpenSubKey("Software\Policies\Microsoft\Internet Explorer\Restrictions", True)
-            tbsettings(4) = regkey.GetValue("NoSelectDownloadDir")
             regkey = Registry.CurrentUser.OpenSubKey("Software\Policies\Microsoft\Internet Explorer\Control Panel", True)
             tbsettings(5) = regkey.GetValue("Proxy")
 

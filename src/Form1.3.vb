@@ -85,6 +85,7 @@ Partial Public Class Form1
         ' changes. Any handler wired to these boxes runs here, after the writes above.
         sec1.CheckState = CheckState.Unchecked
         sec2.CheckState = CheckState.Unchecked
+        sec3.CheckState = CheckState.Unchecked
         ' Assigning Text raises TextChanged on each combo box.
         ComboBox1.Text = "Automatic"
         ComboBox2.Text = "Turn On"
@@ -368,7 +369,7 @@ Partial Public Class Form1
         regkey = Registry.CurrentUser.OpenSubKey("Software", True)
         regkey.CreateSubKey("Policies\Microsoft\Internet Explorer\Infodelivery\Restrictions")
 
-        regkey = Registry.CurrentUser.OpenSubKey("Software\Policies\Microsoft\Internet Explorer\Infodelivery\", True)
+        regkey = Registry.CurrentUser.OpenSubKey("Software\Policies\Microsoft\Internet Explorer\Infodelivery\Restrictions", True)
         regkey.SetValue("NoChangeDefaultSearchProvider", 0)
         regkey.Close()
 
@@ -450,15 +451,14 @@ Partial Public Class Form1
 
             regkey = Registry.CurrentUser.OpenSubKey("Software\Policies\Microsoft\Internet Explorer\Main", True)
             regkey.SetValue("SmoothScroll", 1)
-            ' All of these run in one Try. DeleteValue without a second argument throws when the
-            ' value is absent, so the first missing name skips every later delete in this list and
-            ' the Close. SmoothScroll is written before the deletes, so it is set even then.
-            regkey.DeleteValue("UseClearType")
-            regkey.DeleteValue("Play_Animations")
-            regkey.DeleteValue("Play_Background_Sounds")
-            regkey.DeleteValue("Display Inline Videos")
-            regkey.DeleteValue("Display Inline Images")
-            regkey.DeleteValue("Enable AutoImageResize")
+            ' With False, DeleteValue does not throw for an absent value, so one missing name does
+            ' not stop the remaining deletes.
+            regkey.DeleteValue("UseClearType", False)
+            regkey.DeleteValue("Play_Animations", False)
+            regkey.DeleteValue("Play_Background_Sounds", False)
+            regkey.DeleteValue("Display Inline Videos", False)
+            regkey.DeleteValue("Display Inline Images", False)
+            regkey.DeleteValue("Enable AutoImageResize", False)
             regkey.Close()
         Catch u As Exception
 

@@ -376,6 +376,28 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
+    ''' Same fallback as the other link handlers; opens the browser tips page.
+    ''' </summary>
+    Private Sub ietips_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles ietips.LinkClicked
+        Try
+            Shell("http://www.helpsite.example/ietips/")
+        Catch ex As Exception
+            System.Diagnostics.Process.Start("http://www.helpsite.example/ietips/")
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Same fallback as the other link handlers; opens the beinpc site.
+    ''' </summary>
+    Private Sub beinpc_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles beinpc.LinkClicked
+        Try
+            Shell("http://www.beinpc.example/")
+        Catch ex As Exception
+            System.Diagnostics.Process.Start("http://www.beinpc.example/")
+        End Try
+    End Sub
+
+    ''' <summary>
     ''' A click on the picture opens a page through the same fallback used by the link labels.
     ''' </summary>
     Private Sub PictureBox4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox4.Click

@@ -151,6 +151,8 @@ Partial Class Form1
         Me.a1 = New System.Windows.Forms.CheckBox()
         Me.AboutPanel = New System.Windows.Forms.Panel()
         Me.Syvirio = New System.Windows.Forms.LinkLabel()
+        Me.ietips = New System.Windows.Forms.LinkLabel()
+        Me.beinpc = New System.Windows.Forms.LinkLabel()
         Me.GroupBox5 = New System.Windows.Forms.GroupBox()
         Me.welvero = New System.Windows.Forms.LinkLabel()
         Me.bratatix = New System.Windows.Forms.LinkLabel()
@@ -1757,6 +1759,8 @@ Partial Class Form1
         '
         Me.AboutPanel.BackColor = System.Drawing.SystemColors.Window
         Me.AboutPanel.Controls.Add(Me.Syvirio)
+        Me.AboutPanel.Controls.Add(Me.ietips)
+        Me.AboutPanel.Controls.Add(Me.beinpc)
         Me.AboutPanel.Controls.Add(Me.GroupBox5)
         Me.AboutPanel.Controls.Add(Me.RichTextBox1)
         Me.AboutPanel.Controls.Add(Me.PictureBox4)
@@ -1776,6 +1780,30 @@ Partial Class Form1
         Me.Syvirio.TabIndex = 15
         Me.Syvirio.TabStop = True
         Me.Syvirio.Text = "Sam Sample (MVP)"
+        '
+        'ietips
+        '
+        Me.ietips.AutoSize = True
+        Me.ietips.Font = New System.Drawing.Font("Segoe UI", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.ietips.LinkBehavior = System.Windows.Forms.LinkBehavior.HoverUnderline
+        Me.ietips.Location = New System.Drawing.Point(300, 30)
+        Me.ietips.Name = "ietips"
+        Me.ietips.Size = New System.Drawing.Size(148, 17)
+        Me.ietips.TabIndex = 17
+        Me.ietips.TabStop = True
+        Me.ietips.Text = "Internet Explorer Tips"
+        '
+        'beinpc
+        '
+        Me.beinpc.AutoSize = True
+        Me.beinpc.Font = New System.Drawing.Font("Segoe UI", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.beinpc.LinkBehavior = System.Windows.Forms.LinkBehavior.HoverUnderline
+        Me.beinpc.Location = New System.Drawing.Point(470, 30)
+        Me.beinpc.Name = "beinpc"
+        Me.beinpc.Size = New System.Drawing.Size(47, 17)
+        Me.beinpc.TabIndex = 18
+        Me.beinpc.TabStop = True
+        Me.beinpc.Text = "beinpc"
         '
         'GroupBox5
         '
