@@ -11,4 +11,17 @@ Public Class StartTests
             Assert.Equal("Hide", toggle.Text)
         Next
     End Sub
+
+    <Fact>
+    Public Sub EachLinkBringsItsPageForwardAndBoldsOnlyItself()
+        Dim pages = New Dictionary(Of LinkLabel, Panel) From {
+            {Form.bo, Form.BrowsingPanel}, {Form.CleanFiles, Form.CleanPanel}, {Form.TweakIE, Form.TweakPanel},
+            {Form.Restrictions, Form.resPanel}, {Form.Security, Form.SecurityPanel}, {Form.Repair, Form.RepairPanel},
+            {Form.About, Form.AboutPanel}, {Form.Welcome, Form.WelcomePanel}}
+        For Each page In pages
+            Follow(page.Key)
+            Assert.True(pages.Values.All(Function(p) Form.Controls.GetChildIndex(page.Value) <= Form.Controls.GetChildIndex(p)), page.Key.Name)
+            Assert.Equal({page.Key.Name}, pages.Keys.Where(Function(l) l.Font.Bold).Select(Function(l) l.Name))
+        Next
+    End Sub
 End Class
