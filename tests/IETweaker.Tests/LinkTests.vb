@@ -7,6 +7,7 @@ Public Class LinkTests
     <Fact>
     Public Sub EachWebLinkReachesTheCallThatOpensItsAddress()
         For Each link In {Form.Disclaimer, Form.bratatix, Form.welvero, Form.updates, Form.Syvirio, Form.ietips, Form.beinpc}
+            Assert.Same(Form, link.FindForm())
             Dim thrown = Assert.Throws(Of TargetInvocationException)(Sub() Follow(link))
             Assert.IsType(Of Win32Exception)(thrown.InnerException)
         Next

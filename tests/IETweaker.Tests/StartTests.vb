@@ -24,4 +24,21 @@ Public Class StartTests
             Assert.Equal({page.Key.Name}, pages.Keys.Where(Function(l) l.Font.Bold).Select(Function(l) l.Name))
         Next
     End Sub
+
+    <Fact>
+    Public Sub AMissingValueReadsAsZeroWhileAMissingKeySendsTheWholeGroupToItsDefaults()
+        Click(Form.secReset)
+        Form.bt1.Checked = True
+        Click(Form.btApply)
+        Registry.CurrentUser.OpenSubKey(Policies & "PhishingFilter", True).DeleteValue("Enabled")
+        Registry.CurrentUser.OpenSubKey(Policies & "LinksBar", True).DeleteValue("Enabled")
+        StartAgain()
+        Assert.Equal("Turn Off", Form.ComboBox1.Text)
+        Assert.Equal({True, True}, Ticked(Form.bt1, Form.bt2))
+        Registry.CurrentUser.DeleteSubKeyTree(Policies & "PhishingFilter")
+        Registry.CurrentUser.DeleteSubKeyTree(Policies & "LinksBar")
+        StartAgain()
+        Assert.Equal("Automatic", Form.ComboBox1.Text)
+        Assert.Equal({False, False}, Ticked(Form.bt1, Form.bt2))
+    End Sub
 End Class
