@@ -2,7 +2,11 @@ Public Class BrowsingTests
     Inherits FormTest
 
     Private Const Main As String = Policies & "Main"
-    Private ReadOnly Names As String() = {"UseClearType", "Play_Animations", "Play_Background_Sounds", "Display Inline Images", "Enable AutoImageResize"}
+
+    Private Shared Function Values() As Object()
+        Return {"SmoothScroll", "UseClearType", "Play_Animations", "Play_Background_Sounds", "Display Inline Images",
+                "Enable AutoImageResize"}.Select(Function(n) Value(Main, n)).ToArray()
+    End Function
 
     Private Function Boxes() As CheckBox()
         Return {Form.browsing1, Form.browsing2, Form.browsing3, Form.browsing4, Form.browsing6, Form.browsing7}
@@ -10,18 +14,8 @@ Public Class BrowsingTests
 
     <Fact>
     Public Sub ApplyShowsOnTheNextStartAndResetRemovesTheValues()
-        Check(True, Boxes())
-        Click(Form.browsingApply)
-        Assert.Equal({RestartMessage}, Messages)
-        Assert.Equal(New Object() {0, "no", "yes", "yes", "no", "no"}, {"SmoothScroll"}.Concat(Names).Select(Function(n) Value(Main, n)))
-        StartAgain()
-        Assert.All(Boxes(), Sub(b) Assert.True(b.Checked, b.Name))
-
-        Click(Form.browsingReset)
-        Assert.Equal({RestartMessage}, Messages)
-        Assert.Equal(1, Value(Main, "SmoothScroll"))
-        Assert.All(Names, Sub(n) Assert.Null(Value(Main, n)))
-        Assert.All(Boxes(), Sub(b) Assert.False(b.Checked, b.Name))
+        ApplyThenReset(AddressOf Boxes, Function() Form.browsingApply, Function() Form.browsingReset, AddressOf Values,
+                       New Object() {0, "no", "yes", "yes", "no", "no"}, New Object() {1, Nothing, Nothing, Nothing, Nothing, Nothing})
     End Sub
 
     <Fact>

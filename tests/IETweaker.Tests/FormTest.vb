@@ -95,6 +95,28 @@ Public MustInherit Class FormTest
         Loop
     End Function
 
+    ''' <summary>
+    ''' Ticks every box and applies, checks the values written and that the next start shows the boxes
+    ''' ticked; then resets, checks the values written and that the boxes are unticked, now and after
+    ''' the next start.
+    ''' </summary>
+    Protected Sub ApplyThenReset(boxes As Func(Of CheckBox()), apply As Func(Of Button), reset As Func(Of Button),
+                                 values As Func(Of Object()), applied As Object(), defaults As Object())
+        Check(True, boxes())
+        Click(apply())
+        Assert.Equal({RestartMessage}, Messages)
+        Assert.Equal(applied, values())
+        StartAgain()
+        Assert.All(boxes(), Sub(b) Assert.True(b.Checked, b.Name))
+
+        Click(reset())
+        Assert.Equal({RestartMessage}, Messages)
+        Assert.Equal(defaults, values())
+        Assert.All(boxes(), Sub(b) Assert.False(b.Checked, b.Name))
+        StartAgain()
+        Assert.All(boxes(), Sub(b) Assert.False(b.Checked, b.Name))
+    End Sub
+
     Protected Shared Function Value(path As String, name As String) As Object
         Using key = Registry.CurrentUser.OpenSubKey(path)
             Return If(key Is Nothing, Nothing, key.GetValue(name))

@@ -17,19 +17,8 @@ Public Class RestrictionsTests
 
     <Fact>
     Public Sub ApplyShowsOnTheNextStartAndResetWritesTheUntickedValues()
-        Check(True, Boxes())
-        Click(Form.rApply)
-        Assert.Equal({RestartMessage}, Messages)
-        Assert.Equal(New Object() {1, 1, 1, 1, 1, 1, 1, "no", 1, "no", 0}, Values())
-        StartAgain()
-        Assert.All(Boxes(), Sub(b) Assert.True(b.Checked, b.Name))
-
-        Click(Form.rReset)
-        Assert.Equal({RestartMessage}, Messages)
-        Assert.Equal(New Object() {0, 0, 0, 0, 0, 0, 0, Nothing, 0, Nothing, 1}, Values())
-        Assert.All(Boxes(), Sub(b) Assert.False(b.Checked, b.Name))
-        StartAgain()
-        Assert.All(Boxes(), Sub(b) Assert.False(b.Checked, b.Name))
+        ApplyThenReset(AddressOf Boxes, Function() Form.rApply, Function() Form.rReset, AddressOf Values,
+                       New Object() {1, 1, 1, 1, 1, 1, 1, "no", 1, "no", 0}, New Object() {0, 0, 0, 0, 0, 0, 0, Nothing, 0, Nothing, 1})
     End Sub
 
     <Fact>
@@ -64,18 +53,7 @@ Public Class RestrictionsTests
 
     <Fact>
     Public Sub SettingsApplyShowsOnTheNextStartAndResetWritesZeros()
-        Check(True, SettingsBoxes())
-        Click(Form.rsApply)
-        Assert.Equal({RestartMessage}, Messages)
-        Assert.All(SettingsValues(), Sub(v) Assert.Equal(1, v))
-        StartAgain()
-        Assert.All(SettingsBoxes(), Sub(b) Assert.True(b.Checked, b.Name))
-
-        Click(Form.rsReset)
-        Assert.Equal({RestartMessage}, Messages)
-        Assert.All(SettingsValues(), Sub(v) Assert.Equal(0, v))
-        Assert.All(SettingsBoxes(), Sub(b) Assert.False(b.Checked, b.Name))
-        StartAgain()
-        Assert.All(SettingsBoxes(), Sub(b) Assert.False(b.Checked, b.Name))
+        ApplyThenReset(AddressOf SettingsBoxes, Function() Form.rsApply, Function() Form.rsReset, AddressOf SettingsValues,
+                       Enumerable.Repeat(Of Object)(1, 10).ToArray(), Enumerable.Repeat(Of Object)(0, 10).ToArray())
     End Sub
 End Class

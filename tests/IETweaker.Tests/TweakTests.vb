@@ -16,19 +16,8 @@ Public Class TweakTests
 
     <Fact>
     Public Sub BasicTweaksApplyShowsOnTheNextStartAndResetWritesTheUntickedValues()
-        Check(True, BasicBoxes())
-        Click(Form.btApply)
-        Assert.Equal({RestartMessage}, Messages)
-        Assert.Equal(New Object() {1, 0, 1, 0, 1, 1, 1, 1, 1, 1, 1}, BasicValues())
-        StartAgain()
-        Assert.All(BasicBoxes(), Sub(b) Assert.True(b.Checked, b.Name))
-
-        Click(Form.btReset)
-        Assert.Equal({RestartMessage}, Messages)
-        Assert.Equal(New Object() {0, 1, 0, 1, 0, 0, 0, 0, 0, 0, 0}, BasicValues())
-        Assert.All(BasicBoxes(), Sub(b) Assert.False(b.Checked, b.Name))
-        StartAgain()
-        Assert.All(BasicBoxes(), Sub(b) Assert.False(b.Checked, b.Name))
+        ApplyThenReset(AddressOf BasicBoxes, Function() Form.btApply, Function() Form.btReset, AddressOf BasicValues,
+                       New Object() {1, 0, 1, 0, 1, 1, 1, 1, 1, 1, 1}, New Object() {0, 1, 0, 1, 0, 0, 0, 0, 0, 0, 0})
     End Sub
 
     <Fact>
@@ -52,17 +41,8 @@ Public Class TweakTests
 
     <Fact>
     Public Sub BrowserMenusApplyShowsOnTheNextStartAndResetWritesZeros()
-        Check(True, MenuBoxes())
-        Click(Form.bmApply)
-        Assert.Equal({RestartMessage}, Messages)
-        Assert.All(MenuValues(), Sub(v) Assert.Equal(1, v))
-        StartAgain()
-        Assert.All(MenuBoxes(), Sub(b) Assert.True(b.Checked, b.Name))
-
-        Click(Form.bmReset)
-        Assert.Equal({RestartMessage}, Messages)
-        Assert.All(MenuValues(), Sub(v) Assert.Equal(0, v))
-        Assert.All(MenuBoxes(), Sub(b) Assert.False(b.Checked, b.Name))
+        ApplyThenReset(AddressOf MenuBoxes, Function() Form.bmApply, Function() Form.bmReset, AddressOf MenuValues,
+                       Enumerable.Repeat(Of Object)(1, 8).ToArray(), Enumerable.Repeat(Of Object)(0, 8).ToArray())
     End Sub
 
     Private Function ToolbarBoxes() As CheckBox()
@@ -78,19 +58,8 @@ Public Class TweakTests
 
     <Fact>
     Public Sub ToolbarsApplyShowsOnTheNextStartAndResetWritesTheUntickedValues()
-        Check(True, ToolbarBoxes())
-        Click(Form.tApply)
-        Assert.Equal({RestartMessage}, Messages)
-        Assert.Equal(New Object() {1, 0, 0, 1, 1, 1, 0, 0}, ToolbarValues())
-        StartAgain()
-        Assert.All(ToolbarBoxes(), Sub(b) Assert.True(b.Checked, b.Name))
-
-        Click(Form.tReset)
-        Assert.Equal({RestartMessage}, Messages)
-        Assert.Equal(New Object() {0, 1, 1, 0, 0, 0, 1, 1}, ToolbarValues())
-        Assert.All(ToolbarBoxes(), Sub(b) Assert.False(b.Checked, b.Name))
-        StartAgain()
-        Assert.All(ToolbarBoxes(), Sub(b) Assert.False(b.Checked, b.Name))
+        ApplyThenReset(AddressOf ToolbarBoxes, Function() Form.tApply, Function() Form.tReset, AddressOf ToolbarValues,
+                       New Object() {1, 0, 0, 1, 1, 1, 0, 0}, New Object() {0, 1, 1, 0, 0, 0, 1, 1})
     End Sub
 
     <Fact>
