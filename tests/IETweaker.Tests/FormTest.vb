@@ -129,12 +129,6 @@ Public MustInherit Class FormTest
         End Using
     End Function
 
-    Protected Shared Sub SetValue(path As String, name As String, data As Object)
-        Using key = Registry.CurrentUser.CreateSubKey(path)
-            key.SetValue(name, data)
-        End Using
-    End Sub
-
     Protected Shared Sub Check(state As Boolean, ParamArray boxes As CheckBox())
         For Each box In boxes
             box.Checked = state
