@@ -5,7 +5,7 @@ Partial Public Class Form1
 
 #Region "RESET"
     ''' <summary>
-    ''' Resets the form controls and writes default policy values, mostly under HKCU and one under
+    ''' Resets the form controls and writes default policy values, mostly under HKCU and two under
     ''' HKLM, then starts the browser's built-in reset. Most steps have no Try, so a registry
     ''' exception ends the method: earlier writes and control changes stay, later ones are skipped,
     ''' and the built-in reset never starts.
@@ -317,10 +317,10 @@ Partial Public Class Form1
         a5.CheckState = CheckState.Unchecked
 
         'tabs
-        regkey = Registry.CurrentUser.OpenSubKey("Software", True)
+        regkey = Registry.LocalMachine.OpenSubKey("Software", True)
         regkey.CreateSubKey("Policies\Microsoft\Internet Explorer\TabbedBrowsing")
 
-        regkey = Registry.CurrentUser.OpenSubKey("Software\Policies\Microsoft\Internet Explorer\TabbedBrowsing", True)
+        regkey = Registry.LocalMachine.OpenSubKey("Software\Policies\Microsoft\Internet Explorer\TabbedBrowsing", True)
         regkey.SetValue("Enabled", 1)
         regkey.Close()
 
@@ -401,7 +401,7 @@ Partial Public Class Form1
         regkey.CreateSubKey("Policies\Microsoft\Internet Explorer\Control Panel")
 
         regkey = Registry.CurrentUser.OpenSubKey("Software\Policies\Microsoft\Internet Explorer\Control Panel", True)
-        regkey.SetValue("Advanced", 1)
+        regkey.SetValue("Advanced", 0)
         regkey.Close()
 
         r1.CheckState = CheckState.Unchecked
