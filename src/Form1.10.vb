@@ -30,9 +30,10 @@ Partial Public Class Form1
         'Security Zone
         'Set as Enabled
         Try
-            ' Every key is opened with writable True, which needs write permission even though
-            ' this form only reads. A missing key makes OpenSubKey return Nothing, and the next
-            ' GetValue then throws. Each group then falls back to its Catch defaults as a whole.
+            ' Every CurrentUser key is opened with writable True, which needs write permission
+            ' even though this form only reads; the LocalMachine keys are opened read-only. A
+            ' missing key makes OpenSubKey return Nothing, and the next GetValue then throws. Each
+            ' group then falls back to its Catch defaults as a whole.
             regkey = Registry.CurrentUser.OpenSubKey("Software\Policies\Microsoft\Internet Explorer\PhishingFilter", True)
             zone(1) = regkey.GetValue("PreventOverride")
             regkey = Registry.CurrentUser.OpenSubKey("Software\Policies\Microsoft\Internet Explorer\Safety\PrivacIE", True)
@@ -294,10 +295,9 @@ Partial Public Class Form1
             formsuggest = regkey.GetValue("Use FormSuggest")
             regkey = Registry.CurrentUser.OpenSubKey("Software\Policies\Microsoft\Windows\CurrentVersion\Explorer\AutoComplete", True)
             autosuggest = regkey.GetValue("AutoSuggest")
-            ' This key is under LocalMachine and opened writable, which fails without
-            ' administrator rights. The exception then unchecks all ten r boxes, including those
-            ' already set from CurrentUser values above.
-            regkey = Registry.LocalMachine.OpenSubKey("Software\Policies\Microsoft\Internet Explorer\TabbedBrowsing", True)
+            ' This key is under LocalMachine and opened read-only, so it can be read without
+            ' administrator rights.
+            regkey = Registry.LocalMachine.OpenSubKey("Software\Policies\Microsoft\Internet Explorer\TabbedBrowsing")
             toolbar(10) = regkey.GetValue("Enabled")
 
             If toolbar(1) = 1 Then
@@ -387,7 +387,7 @@ Partial Public Class Form1
             regkey = Registry.CurrentUser.OpenSubKey("Software\Policies\Microsoft\Internet Explorer\ZOOM", True)
             iexplore(8) = regkey.GetValue("ZoomDisabled")
             'Instant Search
-            regkey = Registry.LocalMachine.OpenSubKey("Software\Policies\Microsoft\Internet Explorer\Infodelivery\Restrictions", True)
+            regkey = Registry.LocalMachine.OpenSubKey("Software\Policies\Microsoft\Internet Explorer\Infodelivery\Restrictions")
             iexplore(9) = regkey.GetValue("NoSearchBox")
             'Caret
             regkey = Registry.CurrentUser.OpenSubKey("Software\Policies\Microsoft\Internet Explorer\CaretBrowsing", True)
