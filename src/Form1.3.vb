@@ -304,8 +304,7 @@ Partial Public Class Form1
         regkey.CreateSubKey("Microsoft\Internet Explorer")
 
         regkey = Registry.CurrentUser.OpenSubKey("Software\Microsoft\Internet Explorer", True)
-        ' False means a missing value is not an error, so this delete needs no Try, unlike the
-        ' deletes further down.
+        ' False means a missing value is not an error, so this delete needs no Try.
         regkey.DeleteValue("Download Directory", False)
         regkey.Close()
         ' Shows "Default" to match the Download Directory value, which is now absent.
@@ -329,9 +328,8 @@ Partial Public Class Form1
             regkey = Registry.CurrentUser.OpenSubKey("Software", True)
             regkey.CreateSubKey("Policies\Microsoft\Windows\CurrentVersion\Explorer\AutoComplete")
             regkey = Registry.CurrentUser.OpenSubKey("Software\Policies\Microsoft\Windows\CurrentVersion\Explorer\AutoComplete", True)
-            ' Without the False argument, DeleteValue throws when AutoSuggest is absent. The empty
-            ' Catch lets the reset carry on.
-            regkey.DeleteValue("AutoSuggest")
+            ' With False, an absent AutoSuggest is not an error, so the Close still runs.
+            regkey.DeleteValue("AutoSuggest", False)
             regkey.Close()
         Catch ex As Exception
 
@@ -347,9 +345,8 @@ Partial Public Class Form1
             regkey = Registry.CurrentUser.OpenSubKey("Software", True)
             regkey.CreateSubKey("Policies\Microsoft\Internet Explorer\Main")
             regkey = Registry.CurrentUser.OpenSubKey("Software\Policies\Microsoft\Internet Explorer\Main", True)
-            ' Throws when Use FormSuggest is absent. The empty Catch keeps the remaining steps
-            ' running.
-            regkey.DeleteValue("Use FormSuggest")
+            ' With False, an absent Use FormSuggest is not an error, so the Close still runs.
+            regkey.DeleteValue("Use FormSuggest", False)
             regkey.Close()
         Catch ex As Exception
 

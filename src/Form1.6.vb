@@ -451,10 +451,9 @@ Partial Public Class Form1
             regkey = Registry.CurrentUser.OpenSubKey("Software", True)
             regkey.CreateSubKey("Microsoft\Internet Explorer")
             regkey = Registry.CurrentUser.OpenSubKey("Software\Microsoft\Internet Explorer", True)
-            ' DeleteValue throws when "Download Directory" is absent, for example when Browse was
-            ' never used. The empty Catch lets the reset reach the form updates and the closing
-            ' message either way. It also hides any other failure in this block.
-            regkey.DeleteValue("Download Directory")
+            ' With False, an absent "Download Directory" (Browse never used) is not an error, so
+            ' the Close still runs. The empty Catch hides any other failure in this block.
+            regkey.DeleteValue("Download Directory", False)
             regkey.Close()
         Catch ex As Exception
 

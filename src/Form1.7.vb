@@ -123,14 +123,13 @@ Partial Public Class Form1
             regkey = Registry.CurrentUser.OpenSubKey("Software\Policies\Microsoft\Internet Explorer\Control Panel", True)
             regkey.SetValue("FormSuggest", 0)
             regkey.Close()
-            ' The Main value is removed rather than set to 0. DeleteValue throws if the value is
-            ' absent, for example when the box was never applied, and the Catch lets the click
-            ' carry on to r8.
+            ' The Main value is removed rather than set to 0. With False, an absent value, for
+            ' example when the box was never applied, is not an error.
             Try
                 regkey = Registry.CurrentUser.OpenSubKey("Software", True)
                 regkey.CreateSubKey("Policies\Microsoft\Internet Explorer\Main")
                 regkey = Registry.CurrentUser.OpenSubKey("Software\Policies\Microsoft\Internet Explorer\Main", True)
-                regkey.DeleteValue("Use FormSuggest")
+                regkey.DeleteValue("Use FormSuggest", False)
                 regkey.Close()
             Catch ex As Exception
             End Try
@@ -159,13 +158,12 @@ Partial Public Class Form1
             regkey.SetValue("AutoSuggest", "no")
             regkey.Close()
         Else
-            ' Unchecking removes AutoSuggest; the Catch covers the case where it was never
-            ' written.
+            ' Unchecking removes AutoSuggest; False covers the case where it was never written.
             Try
                 regkey = Registry.CurrentUser.OpenSubKey("Software", True)
                 regkey.CreateSubKey("Policies\Microsoft\Windows\CurrentVersion\Explorer\AutoComplete")
                 regkey = Registry.CurrentUser.OpenSubKey("Software\Policies\Microsoft\Windows\CurrentVersion\Explorer\AutoComplete", True)
-                regkey.DeleteValue("AutoSuggest")
+                regkey.DeleteValue("AutoSuggest", False)
                 regkey.Close()
             Catch ex As Exception
             End Try
@@ -207,13 +205,12 @@ Partial Public Class Form1
         ' 1 is the value rApply_Click writes for an unchecked r10.
         regkey.SetValue("Enabled", 1)
         regkey.Close()
-        ' Deletion matches the unchecked r9 branch; the Catch covers a value that was never
-        ' written.
+        ' Deletion matches the unchecked r9 branch; False covers a value that was never written.
         Try
             regkey = Registry.CurrentUser.OpenSubKey("Software", True)
             regkey.CreateSubKey("Policies\Microsoft\Windows\CurrentVersion\Explorer\AutoComplete")
             regkey = Registry.CurrentUser.OpenSubKey("Software\Policies\Microsoft\Windows\CurrentVersion\Explorer\AutoComplete", True)
-            regkey.DeleteValue("AutoSuggest")
+            regkey.DeleteValue("AutoSuggest", False)
             regkey.Close()
         Catch ex As Exception
         End Try
@@ -230,7 +227,7 @@ Partial Public Class Form1
             regkey = Registry.CurrentUser.OpenSubKey("Software", True)
             regkey.CreateSubKey("Policies\Microsoft\Internet Explorer\Main")
             regkey = Registry.CurrentUser.OpenSubKey("Software\Policies\Microsoft\Internet Explorer\Main", True)
-            regkey.DeleteValue("Use FormSuggest")
+            regkey.DeleteValue("Use FormSuggest", False)
             regkey.Close()
         Catch ex As Exception
         End Try

@@ -38,14 +38,13 @@ Partial Public Class Form1
             regkey.SetValue("UseClearType", "no")
             regkey.Close()
         Else
-            ' DeleteValue with one argument throws when the value is absent, so this empty Catch
-            ' turns "already absent" into no change. Any other failure inside the block is ignored
-            ' as well.
+            ' With False, DeleteValue does not throw when the value is already absent, so the Close
+            ' still runs. The empty Catch ignores any other failure inside the block.
             Try
                 regkey = Registry.CurrentUser.OpenSubKey("Software", True)
                 regkey.CreateSubKey("Policies\Microsoft\Internet Explorer\Main")
                 regkey = Registry.CurrentUser.OpenSubKey("Software\Policies\Microsoft\Internet Explorer\Main", True)
-                regkey.DeleteValue("UseClearType")
+                regkey.DeleteValue("UseClearType", False)
                 regkey.Close()
             Catch ex As Exception
 
@@ -64,7 +63,7 @@ Partial Public Class Form1
                 regkey = Registry.CurrentUser.OpenSubKey("Software", True)
                 regkey.CreateSubKey("Policies\Microsoft\Internet Explorer\Main")
                 regkey = Registry.CurrentUser.OpenSubKey("Software\Policies\Microsoft\Internet Explorer\Main", True)
-                regkey.DeleteValue("Play_Animations")
+                regkey.DeleteValue("Play_Animations", False)
                 regkey.Close()
             Catch ex As Exception
 
@@ -81,7 +80,7 @@ Partial Public Class Form1
                 regkey = Registry.CurrentUser.OpenSubKey("Software", True)
                 regkey.CreateSubKey("Policies\Microsoft\Internet Explorer\Main")
                 regkey = Registry.CurrentUser.OpenSubKey("Software\Policies\Microsoft\Internet Explorer\Main", True)
-                regkey.DeleteValue("Play_Background_Sounds")
+                regkey.DeleteValue("Play_Background_Sounds", False)
                 regkey.Close()
             Catch ex As Exception
 
@@ -98,7 +97,7 @@ Partial Public Class Form1
                 regkey = Registry.CurrentUser.OpenSubKey("Software", True)
                 regkey.CreateSubKey("Policies\Microsoft\Internet Explorer\Main")
                 regkey = Registry.CurrentUser.OpenSubKey("Software\Policies\Microsoft\Internet Explorer\Main", True)
-                regkey.DeleteValue("Display Inline Images")
+                regkey.DeleteValue("Display Inline Images", False)
                 regkey.Close()
             Catch ex As Exception
 
@@ -115,7 +114,7 @@ Partial Public Class Form1
                 regkey = Registry.CurrentUser.OpenSubKey("Software", True)
                 regkey.CreateSubKey("Policies\Microsoft\Internet Explorer\Main")
                 regkey = Registry.CurrentUser.OpenSubKey("Software\Policies\Microsoft\Internet Explorer\Main", True)
-                regkey.DeleteValue("Enable AutoImageResize")
+                regkey.DeleteValue("Enable AutoImageResize", False)
                 regkey.Close()
             Catch ex As Exception
 
@@ -142,10 +141,10 @@ Partial Public Class Form1
             regkey.DeleteValue("Enable AutoImageResize", False)
             regkey.Close()
         Catch ex As Exception
-
+            MsgBox(ex.Message)
+            Exit Sub
         End Try
-        ' The boxes are cleared even when the registry writes above failed, because the Catch
-        ' swallows the error.
+        ' Reached only when the registry writes above went through.
         browsing1.CheckState = False
         browsing2.CheckState = False
         browsing3.CheckState = False
@@ -165,10 +164,9 @@ Partial Public Class Form1
             ' An empty value name writes the key's default (unnamed) value.
             regkey.SetValue("", "http://")
             regkey.Close()
-            ' The same message appears whether or not the write succeeded.
             MsgBox("For changes to take effect, you will need to restart Internet Explorer")
         Catch ex As Exception
-            MsgBox("For changes to take effect, you will need to restart Internet Explorer")
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -304,7 +302,7 @@ Partial Public Class Form1
             regkey = Registry.CurrentUser.OpenSubKey("Software", True)
             ' The key opened on the line above is replaced straight away. No CreateSubKey runs
             ' here, so if Internet Settings is absent, regkey is Nothing, SetValue throws, and the
-            ' shorter message in the Catch is shown.
+            ' Catch shows the error.
             regkey = Registry.CurrentUser.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Internet Settings", True)
             ' An Integer argument is stored as a DWORD. Both limits are set to 16.
             regkey.SetValue("MaxConnectionsPerServer", 16)
@@ -316,7 +314,7 @@ Partial Public Class Form1
             Shell("regsvr32 Mshtml.dll /s")
             MsgBox("For changes to take effect, you will need to restart Internet Explorer If it won't help try resetting IE to default.")
         Catch ex As Exception
-            MsgBox("For changes to take effect, you will need to restart Internet Explorer")
+            MsgBox(ex.Message)
         End Try
     End Sub
 

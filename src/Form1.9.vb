@@ -16,7 +16,7 @@ Partial Public Class Form1
             regkey.Close()
             MsgBox("For changes to take effect, you will need to restart Internet Explorer")
         Catch ex As Exception
-            MsgBox("For changes to take effect, you will need to restart Internet Explorer")
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -35,7 +35,7 @@ Partial Public Class Form1
             MsgBox("For changes to take effect, you will need to restart Internet Explorer If it won't help try resetting IE to default.")
 
         Catch ex As Exception
-            MsgBox("For changes to take effect, you will need to restart Internet Explorer")
+            MsgBox(ex.Message)
         End Try
     End Sub
 End Class

@@ -43,9 +43,9 @@ Public Class RepairTests
     End Sub
 
     <Fact>
-    Public Sub SlowWithoutInternetSettingsShowsTheShortMessageAndRegistersNothing()
+    Public Sub SlowWithoutInternetSettingsShowsTheErrorAndRegistersNothing()
         Click(Form.slowie)
-        Assert.Equal({RestartMessage}, Messages)
+        Assert.StartsWith("Object reference not set to an instance of an object", Assert.Single(Messages))
         Threading.Thread.Sleep(500)
         Assert.Empty(Started(0))
     End Sub
