@@ -187,7 +187,7 @@ Partial Class Form1
         Me.CleanFiles = New System.Windows.Forms.LinkLabel()
         Me.Welcome = New System.Windows.Forms.LinkLabel()
         Me.FolderBrowserDialog1 = New System.Windows.Forms.FolderBrowserDialog()
-        Me.bo = New System.Windows.Forms.LinkLabel()
+        Me.BrowsingOptions = New System.Windows.Forms.LinkLabel()
         Me.PictureBox3 = New System.Windows.Forms.PictureBox()
         Me.PictureBox4 = New System.Windows.Forms.PictureBox()
         Me.SecurityPanel.SuspendLayout()
@@ -2211,22 +2211,22 @@ Partial Class Form1
         Me.Welcome.TabStop = True
         Me.Welcome.Text = "Welcome"
         '
-        'bo
+        'BrowsingOptions
         '
-        Me.bo.ActiveLinkColor = System.Drawing.SystemColors.ActiveCaption
-        Me.bo.AutoSize = True
-        Me.bo.BackColor = System.Drawing.Color.Transparent
-        Me.bo.DisabledLinkColor = System.Drawing.Color.White
-        Me.bo.Font = New System.Drawing.Font("Segoe UI", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.bo.ForeColor = System.Drawing.Color.White
-        Me.bo.LinkBehavior = System.Windows.Forms.LinkBehavior.HoverUnderline
-        Me.bo.LinkColor = System.Drawing.Color.White
-        Me.bo.Location = New System.Drawing.Point(12, 55)
-        Me.bo.Name = "bo"
-        Me.bo.Size = New System.Drawing.Size(111, 17)
-        Me.bo.TabIndex = 17
-        Me.bo.TabStop = True
-        Me.bo.Text = "Browsing Options"
+        Me.BrowsingOptions.ActiveLinkColor = System.Drawing.SystemColors.ActiveCaption
+        Me.BrowsingOptions.AutoSize = True
+        Me.BrowsingOptions.BackColor = System.Drawing.Color.Transparent
+        Me.BrowsingOptions.DisabledLinkColor = System.Drawing.Color.White
+        Me.BrowsingOptions.Font = New System.Drawing.Font("Segoe UI", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.BrowsingOptions.ForeColor = System.Drawing.Color.White
+        Me.BrowsingOptions.LinkBehavior = System.Windows.Forms.LinkBehavior.HoverUnderline
+        Me.BrowsingOptions.LinkColor = System.Drawing.Color.White
+        Me.BrowsingOptions.Location = New System.Drawing.Point(12, 55)
+        Me.BrowsingOptions.Name = "BrowsingOptions"
+        Me.BrowsingOptions.Size = New System.Drawing.Size(111, 17)
+        Me.BrowsingOptions.TabIndex = 17
+        Me.BrowsingOptions.TabStop = True
+        Me.BrowsingOptions.Text = "Browsing Options"
         '
         'PictureBox3
         '
@@ -2255,7 +2255,7 @@ Partial Class Form1
         Me.BackColor = System.Drawing.SystemColors.Menu
         Me.BackgroundImage = CType(resources.GetObject("$this.BackgroundImage"), System.Drawing.Image)
         Me.ClientSize = New System.Drawing.Size(730, 451)
-        Me.Controls.Add(Me.bo)
+        Me.Controls.Add(Me.BrowsingOptions)
         Me.Controls.Add(Me.About)
         Me.Controls.Add(Me.Repair)
         Me.Controls.Add(Me.Security)

@@ -739,7 +739,7 @@ Partial Public Class Form1
         Security.Font = New System.Drawing.Font(Security.Font, FontStyle.Regular)
         Repair.Font = New System.Drawing.Font(Repair.Font, FontStyle.Regular)
         About.Font = New System.Drawing.Font(About.Font, FontStyle.Regular)
-        ' bo is built from About's font, so it takes About's family and size.
-        bo.Font = New System.Drawing.Font(About.Font, FontStyle.Regular)
+        ' BrowsingOptions is built from About's font, so it takes About's family and size.
+        BrowsingOptions.Font = New System.Drawing.Font(About.Font, FontStyle.Regular)
     End Sub
 End Class

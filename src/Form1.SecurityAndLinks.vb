@@ -239,7 +239,7 @@ Partial Public Class Form1
         Security.Font = New System.Drawing.Font(Security.Font, FontStyle.Regular)
         Repair.Font = New System.Drawing.Font(Repair.Font, FontStyle.Regular)
         About.Font = New System.Drawing.Font(About.Font, FontStyle.Regular)
-        bo.Font = New System.Drawing.Font(About.Font, FontStyle.Regular)
+        BrowsingOptions.Font = New System.Drawing.Font(About.Font, FontStyle.Regular)
     End Sub
 
     Private Sub CleanFiles_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles CleanFiles.LinkClicked
@@ -251,7 +251,7 @@ Partial Public Class Form1
         Security.Font = New System.Drawing.Font(Security.Font, FontStyle.Regular)
         Repair.Font = New System.Drawing.Font(Repair.Font, FontStyle.Regular)
         About.Font = New System.Drawing.Font(About.Font, FontStyle.Regular)
-        bo.Font = New System.Drawing.Font(About.Font, FontStyle.Regular)
+        BrowsingOptions.Font = New System.Drawing.Font(About.Font, FontStyle.Regular)
     End Sub
 
     Private Sub TweakIE_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles TweakIE.LinkClicked
@@ -263,7 +263,7 @@ Partial Public Class Form1
         Security.Font = New System.Drawing.Font(Security.Font, FontStyle.Regular)
         Repair.Font = New System.Drawing.Font(Repair.Font, FontStyle.Regular)
         About.Font = New System.Drawing.Font(About.Font, FontStyle.Regular)
-        bo.Font = New System.Drawing.Font(About.Font, FontStyle.Regular)
+        BrowsingOptions.Font = New System.Drawing.Font(About.Font, FontStyle.Regular)
     End Sub
 
     Private Sub Restrictions_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles Restrictions.LinkClicked
@@ -275,7 +275,7 @@ Partial Public Class Form1
         Security.Font = New System.Drawing.Font(Security.Font, FontStyle.Regular)
         Repair.Font = New System.Drawing.Font(Repair.Font, FontStyle.Regular)
         About.Font = New System.Drawing.Font(About.Font, FontStyle.Regular)
-        bo.Font = New System.Drawing.Font(About.Font, FontStyle.Regular)
+        BrowsingOptions.Font = New System.Drawing.Font(About.Font, FontStyle.Regular)
     End Sub
 
     Private Sub Security_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles Security.LinkClicked
@@ -287,7 +287,7 @@ Partial Public Class Form1
         Restrictions.Font = New System.Drawing.Font(Restrictions.Font, FontStyle.Regular)
         Repair.Font = New System.Drawing.Font(Repair.Font, FontStyle.Regular)
         About.Font = New System.Drawing.Font(About.Font, FontStyle.Regular)
-        bo.Font = New System.Drawing.Font(About.Font, FontStyle.Regular)
+        BrowsingOptions.Font = New System.Drawing.Font(About.Font, FontStyle.Regular)
     End Sub
 
     Private Sub Repair_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles Repair.LinkClicked
@@ -299,7 +299,7 @@ Partial Public Class Form1
         Restrictions.Font = New System.Drawing.Font(Restrictions.Font, FontStyle.Regular)
         Security.Font = New System.Drawing.Font(Security.Font, FontStyle.Regular)
         About.Font = New System.Drawing.Font(About.Font, FontStyle.Regular)
-        bo.Font = New System.Drawing.Font(About.Font, FontStyle.Regular)
+        BrowsingOptions.Font = New System.Drawing.Font(About.Font, FontStyle.Regular)
     End Sub
 
     Private Sub About_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles About.LinkClicked
@@ -311,15 +311,15 @@ Partial Public Class Form1
         Restrictions.Font = New System.Drawing.Font(Restrictions.Font, FontStyle.Regular)
         Security.Font = New System.Drawing.Font(Security.Font, FontStyle.Regular)
         Repair.Font = New System.Drawing.Font(Repair.Font, FontStyle.Regular)
-        bo.Font = New System.Drawing.Font(About.Font, FontStyle.Regular)
+        BrowsingOptions.Font = New System.Drawing.Font(About.Font, FontStyle.Regular)
     End Sub
 
     ''' <summary>
     ''' Same pattern as the other navigation handlers, for the browsing page.
     ''' </summary>
-    Private Sub bo_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles bo.LinkClicked
+    Private Sub BrowsingOptions_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles BrowsingOptions.LinkClicked
         BrowsingPanel.BringToFront()
-        bo.Font = New System.Drawing.Font(About.Font, FontStyle.Bold)
+        BrowsingOptions.Font = New System.Drawing.Font(About.Font, FontStyle.Bold)
         Welcome.Font = New System.Drawing.Font(Welcome.Font, FontStyle.Regular)
         CleanFiles.Font = New System.Drawing.Font(CleanFiles.Font, FontStyle.Regular)
         TweakIE.Font = New System.Drawing.Font(TweakIE.Font, FontStyle.Regular)

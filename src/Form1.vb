@@ -59,7 +59,7 @@ Partial Public Class Form1
     ''' and is only shown when code opens it.
     ''' </summary>
     Friend WithEvents FolderBrowserDialog1 As System.Windows.Forms.FolderBrowserDialog
-    Friend WithEvents bo As System.Windows.Forms.LinkLabel
+    Friend WithEvents BrowsingOptions As System.Windows.Forms.LinkLabel
     Friend WithEvents GroupBox7 As System.Windows.Forms.GroupBox
     Friend WithEvents advReset As System.Windows.Forms.Button
     Friend WithEvents advApply As System.Windows.Forms.Button

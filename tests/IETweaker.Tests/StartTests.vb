@@ -15,7 +15,7 @@ Public Class StartTests
     <Fact>
     Public Sub EachLinkBringsItsPageForwardAndBoldsOnlyItself()
         Dim pages = New Dictionary(Of LinkLabel, Panel) From {
-            {Form.bo, Form.BrowsingPanel}, {Form.CleanFiles, Form.CleanPanel}, {Form.TweakIE, Form.TweakPanel},
+            {Form.BrowsingOptions, Form.BrowsingPanel}, {Form.CleanFiles, Form.CleanPanel}, {Form.TweakIE, Form.TweakPanel},
             {Form.Restrictions, Form.resPanel}, {Form.Security, Form.SecurityPanel}, {Form.Repair, Form.RepairPanel},
             {Form.About, Form.AboutPanel}, {Form.Welcome, Form.WelcomePanel}}
         For Each page In pages
