@@ -15,17 +15,17 @@ Partial Public Class Form1
         ' value that is not numeric throws when it is converted to Integer, and that sends the
         ' whole group to its Catch.
         Dim policies(8) As Integer
-        Dim tbsettings(5) As Integer
+        Dim advanced(5) As Integer
         Dim menus(8) As Integer
-        Dim deltarget(5) As Integer
+        Dim configuration(5) As Integer
         Dim integersettings(2) As Integer
         Dim textsettings(6) As String
-        Dim iexplore(11) As Integer
-        Dim toolbar(10) As Integer
-        Dim formsuggest, autosuggest As String
+        Dim tweaks(11) As Integer
         Dim restrictions(10) As Integer
+        Dim formsuggest, autosuggest As String
+        Dim settings(10) As Integer
         Dim zone(3) As Integer
-        Dim advanced(8) As Integer
+        Dim toolbars(8) As Integer
 
         'Security Zone
         'Set as Enabled
@@ -64,14 +64,14 @@ Partial Public Class Form1
         'Set SmartScreen to Automatic
         Try
             regkey = Registry.CurrentUser.OpenSubKey("Software\Policies\Microsoft\Internet Explorer\PhishingFilter", True)
-            deltarget(1) = regkey.GetValue("Enabled")
+            configuration(1) = regkey.GetValue("Enabled")
             ' A missing Enabled value reads as 0 and shows "Turn Off", yet a missing key shows
             ' "Automatic". Any number other than 0, 1 or 2 leaves the combo box text as it was.
-            If deltarget(1) = 2 Then
+            If configuration(1) = 2 Then
                 ComboBox1.Text = "Automatic"
-            ElseIf deltarget(1) = 1 Then
+            ElseIf configuration(1) = 1 Then
                 ComboBox1.Text = "Manual"
-            ElseIf deltarget(1) = 0 Then
+            ElseIf configuration(1) = 0 Then
                 ComboBox1.Text = "Turn Off"
             End If
         Catch ex As Exception
@@ -81,10 +81,10 @@ Partial Public Class Form1
         'Set InPrivate Browsing to Turn On
         Try
             regkey = Registry.CurrentUser.OpenSubKey("Software\Policies\Microsoft\Internet Explorer\Privacy", True)
-            deltarget(5) = regkey.GetValue("EnableInPrivateBrowsing")
+            configuration(5) = regkey.GetValue("EnableInPrivateBrowsing")
             ' A missing value reads as 0 and shows "Turn Off", while a missing key shows "Turn
             ' On".
-            If deltarget(5) = 0 Then
+            If configuration(5) = 0 Then
                 ComboBox5.Text = "Turn Off"
             Else
                 ComboBox5.Text = "Turn On"
@@ -96,9 +96,9 @@ Partial Public Class Form1
         'Set Display Security Cautions Notifications to Turn On
         Try
             regkey = Registry.CurrentUser.OpenSubKey("Software\Policies\Microsoft\Internet Explorer\Security", True)
-            deltarget(3) = regkey.GetValue("DisableSecuritySettingsCheck")
+            configuration(3) = regkey.GetValue("DisableSecuritySettingsCheck")
             ' A missing value and a missing key both end at "Turn On".
-            If deltarget(3) = 0 Then
+            If configuration(3) = 0 Then
                 ComboBox3.Text = "Turn On"
             Else
                 ComboBox3.Text = "Turn Off"
@@ -110,10 +110,10 @@ Partial Public Class Form1
         'Set Send Microsoft Information about Sites Checked in the SmartScreen Filter to Turn On
         Try
             regkey = Registry.CurrentUser.OpenSubKey("Software\Policies\Microsoft\Internet Explorer\PhishingFilter", True)
-            deltarget(2) = regkey.GetValue("EnabledV8")
+            configuration(2) = regkey.GetValue("EnabledV8")
             ' A missing EnabledV8 value reads as 0 and shows "Turn Off", while a missing key shows
             ' "Turn On".
-            If deltarget(2) = 1 Then
+            If configuration(2) = 1 Then
                 ComboBox2.Text = "Turn On"
             Else
                 ComboBox2.Text = "Turn Off"
@@ -125,8 +125,8 @@ Partial Public Class Form1
         'Set Turn on Ignore Sites List and Information Sharing with Microsoft to Turn On
         Try
             regkey = Registry.CurrentUser.OpenSubKey("Software\Policies\Microsoft\Internet Explorer\Safety\PrivacIE", True)
-            deltarget(4) = regkey.GetValue("DisableInPrivateBlocking")
-            If deltarget(4) = 0 Then
+            configuration(4) = regkey.GetValue("DisableInPrivateBlocking")
+            If configuration(4) = 0 Then
                 ComboBox4.Text = "Turn On"
             Else
                 ComboBox4.Text = "Turn Off"
@@ -203,63 +203,63 @@ Partial Public Class Form1
         'Internet Control Panel
         regkey = Registry.CurrentUser.OpenSubKey("Software\Policies\Microsoft\Internet Explorer\Control Panel", True)
         Try
-            restrictions(10) = regkey.GetValue("Ratings")
-            restrictions(9) = regkey.GetValue("Languages")
-            restrictions(8) = regkey.GetValue("Fonts")
-            restrictions(7) = regkey.GetValue("Connection Settings")
-            restrictions(6) = regkey.GetValue("Colors")
-            restrictions(5) = regkey.GetValue("Certificates")
-            restrictions(4) = regkey.GetValue("CalendarContact")
-            restrictions(3) = regkey.GetValue("Cache")
-            restrictions(2) = regkey.GetValue("Autoconfig")
-            restrictions(1) = regkey.GetValue("Accessibility")
+            settings(10) = regkey.GetValue("Ratings")
+            settings(9) = regkey.GetValue("Languages")
+            settings(8) = regkey.GetValue("Fonts")
+            settings(7) = regkey.GetValue("Connection Settings")
+            settings(6) = regkey.GetValue("Colors")
+            settings(5) = regkey.GetValue("Certificates")
+            settings(4) = regkey.GetValue("CalendarContact")
+            settings(3) = regkey.GetValue("Cache")
+            settings(2) = regkey.GetValue("Autoconfig")
+            settings(1) = regkey.GetValue("Accessibility")
 
-            If restrictions(1) = 1 Then
+            If settings(1) = 1 Then
                 rs1.CheckState = CheckState.Checked
             Else
                 rs1.CheckState = CheckState.Unchecked
             End If
-            If restrictions(2) = 1 Then
+            If settings(2) = 1 Then
                 rs2.CheckState = CheckState.Checked
             Else
                 rs2.CheckState = CheckState.Unchecked
             End If
-            If restrictions(3) = 1 Then
+            If settings(3) = 1 Then
                 rs3.CheckState = CheckState.Checked
             Else
                 rs3.CheckState = CheckState.Unchecked
             End If
-            If restrictions(4) = 1 Then
+            If settings(4) = 1 Then
                 rs4.CheckState = CheckState.Checked
             Else
                 rs4.CheckState = CheckState.Unchecked
             End If
-            If restrictions(5) = 1 Then
+            If settings(5) = 1 Then
                 rs5.CheckState = CheckState.Checked
             Else
                 rs5.CheckState = CheckState.Unchecked
             End If
-            If restrictions(6) = 1 Then
+            If settings(6) = 1 Then
                 rs6.CheckState = CheckState.Checked
             Else
                 rs6.CheckState = CheckState.Unchecked
             End If
-            If restrictions(7) = 1 Then
+            If settings(7) = 1 Then
                 rs7.CheckState = CheckState.Checked
             Else
                 rs7.CheckState = CheckState.Unchecked
             End If
-            If restrictions(8) = 1 Then
+            If settings(8) = 1 Then
                 rs8.CheckState = CheckState.Checked
             Else
                 rs8.CheckState = CheckState.Unchecked
             End If
-            If restrictions(9) = 1 Then
+            If settings(9) = 1 Then
                 rs9.CheckState = CheckState.Checked
             Else
                 rs9.CheckState = CheckState.Unchecked
             End If
-            If restrictions(10) = 1 Then
+            If settings(10) = 1 Then
                 rs10.CheckState = CheckState.Checked
             Else
                 rs10.CheckState = CheckState.Unchecked
@@ -280,17 +280,17 @@ Partial Public Class Form1
         'Restrictions Tab
         Try
             regkey = Registry.CurrentUser.OpenSubKey("Software\Policies\Microsoft\Internet Explorer\Restrictions", True)
-            toolbar(1) = regkey.GetValue("NoExtensionManagement")
-            toolbar(2) = regkey.GetValue("NoExternalBranding")
+            restrictions(1) = regkey.GetValue("NoExtensionManagement")
+            restrictions(2) = regkey.GetValue("NoExternalBranding")
             regkey = Registry.CurrentUser.OpenSubKey("Software\Policies\Microsoft\Internet Explorer\Control Panel", True)
-            toolbar(3) = regkey.GetValue("Advanced")
-            toolbar(8) = regkey.GetValue("ResetWebSettings")
-            toolbar(7) = regkey.GetValue("FormSuggest") 'AutoComplete
-            toolbar(6) = regkey.GetValue("Connwiz Admin Lock")
+            restrictions(3) = regkey.GetValue("Advanced")
+            restrictions(8) = regkey.GetValue("ResetWebSettings")
+            restrictions(7) = regkey.GetValue("FormSuggest") 'AutoComplete
+            restrictions(6) = regkey.GetValue("Connwiz Admin Lock")
             regkey = Registry.CurrentUser.OpenSubKey("Software\Policies\Microsoft\Internet Explorer\Recovery", True)
-            toolbar(4) = regkey.GetValue("NoReopenLastSession")
+            restrictions(4) = regkey.GetValue("NoReopenLastSession")
             regkey = Registry.CurrentUser.OpenSubKey("Software\Policies\Microsoft\Internet Explorer\Infodelivery\Restrictions", True)
-            toolbar(5) = regkey.GetValue("NoChangeDefaultSearchProvider")
+            restrictions(5) = regkey.GetValue("NoChangeDefaultSearchProvider")
             regkey = Registry.CurrentUser.OpenSubKey("Software\Policies\Microsoft\Internet Explorer\Main", True)
             formsuggest = regkey.GetValue("Use FormSuggest")
             regkey = Registry.CurrentUser.OpenSubKey("Software\Policies\Microsoft\Windows\CurrentVersion\Explorer\AutoComplete", True)
@@ -298,46 +298,46 @@ Partial Public Class Form1
             ' This key is under LocalMachine and opened read-only, so it can be read without
             ' administrator rights.
             regkey = Registry.LocalMachine.OpenSubKey("Software\Policies\Microsoft\Internet Explorer\TabbedBrowsing")
-            toolbar(10) = regkey.GetValue("Enabled")
+            restrictions(10) = regkey.GetValue("Enabled")
 
-            If toolbar(1) = 1 Then
+            If restrictions(1) = 1 Then
                 r1.CheckState = CheckState.Checked
             Else
                 r1.CheckState = CheckState.Unchecked
             End If
-            If toolbar(2) = 1 Then
+            If restrictions(2) = 1 Then
                 r2.CheckState = CheckState.Checked
             Else
                 r2.CheckState = CheckState.Unchecked
             End If
-            If toolbar(3) = 1 Then
+            If restrictions(3) = 1 Then
                 r3.CheckState = CheckState.Checked
             Else
                 r3.CheckState = CheckState.Unchecked
             End If
-            If toolbar(4) = 1 Then
+            If restrictions(4) = 1 Then
                 r4.CheckState = CheckState.Checked
             Else
                 r4.CheckState = CheckState.Unchecked
             End If
-            If toolbar(5) = 1 Then
+            If restrictions(5) = 1 Then
                 r5.CheckState = CheckState.Checked
             Else
                 r5.CheckState = CheckState.Unchecked
             End If
-            If toolbar(6) = 1 Then
+            If restrictions(6) = 1 Then
                 r6.CheckState = CheckState.Checked
             Else
                 r6.CheckState = CheckState.Unchecked
             End If
             ' r7 needs the FormSuggest DWORD at 1 and the "Use FormSuggest" string at "no"
             ' together. A Nothing string never equals "no".
-            If (toolbar(7) = 1 And formsuggest = "no") Then
+            If (restrictions(7) = 1 And formsuggest = "no") Then
                 r7.CheckState = CheckState.Checked
             Else
                 r7.CheckState = CheckState.Unchecked
             End If
-            If toolbar(8) = 1 Then
+            If restrictions(8) = 1 Then
                 r8.CheckState = CheckState.Checked
             Else
                 r8.CheckState = CheckState.Unchecked
@@ -349,7 +349,7 @@ Partial Public Class Form1
             End If
             ' r10 is checked when the LocalMachine TabbedBrowsing value is 0, the opposite sense
             ' of the other r boxes.
-            If toolbar(10) = 0 Then
+            If restrictions(10) = 0 Then
                 r10.CheckState = CheckState.Checked
             Else
                 r10.CheckState = CheckState.Unchecked
@@ -367,35 +367,35 @@ Partial Public Class Form1
             r10.CheckState = CheckState.Unchecked
         End Try
 
-        'ToolBar and Menu Tab
+        'Basic Tweaks Tab
         Try
             regkey = Registry.CurrentUser.OpenSubKey("Software\Policies\Microsoft\Internet Explorer\Main", True)
-            iexplore(1) = regkey.GetValue("AlwaysShowMenus")
+            tweaks(1) = regkey.GetValue("AlwaysShowMenus")
             regkey = Registry.CurrentUser.OpenSubKey("Software\Policies\Microsoft\Internet Explorer\LinksBar", True)
-            iexplore(2) = regkey.GetValue("Enabled")
+            tweaks(2) = regkey.GetValue("Enabled")
             regkey = Registry.CurrentUser.OpenSubKey("Software\Policies\Microsoft\Internet Explorer\Toolbar\WebBrowser", True)
-            iexplore(3) = regkey.GetValue("ITBar7Position")
+            tweaks(3) = regkey.GetValue("ITBar7Position")
             regkey = Registry.CurrentUser.OpenSubKey("Software\Policies\Microsoft\Internet Explorer\TabbedBrowsing", True)
-            iexplore(4) = regkey.GetValue("Groups")
+            tweaks(4) = regkey.GetValue("Groups")
             'Suggested Sites
             regkey = Registry.CurrentUser.OpenSubKey("Software\Policies\Microsoft\Internet Explorer\Suggested Sites", True)
-            iexplore(5) = regkey.GetValue("Enabled")
+            tweaks(5) = regkey.GetValue("Enabled")
             regkey = Registry.CurrentUser.OpenSubKey("Software\Policies\Microsoft\Internet Explorer\Toolbars\Restrictions", True)
-            iexplore(6) = regkey.GetValue("NoNavBar")
-            iexplore(7) = regkey.GetValue("NoCommandBar")
+            tweaks(6) = regkey.GetValue("NoNavBar")
+            tweaks(7) = regkey.GetValue("NoCommandBar")
             'Zoom
             regkey = Registry.CurrentUser.OpenSubKey("Software\Policies\Microsoft\Internet Explorer\ZOOM", True)
-            iexplore(8) = regkey.GetValue("ZoomDisabled")
+            tweaks(8) = regkey.GetValue("ZoomDisabled")
             'Instant Search
             regkey = Registry.LocalMachine.OpenSubKey("Software\Policies\Microsoft\Internet Explorer\Infodelivery\Restrictions")
-            iexplore(9) = regkey.GetValue("NoSearchBox")
+            tweaks(9) = regkey.GetValue("NoSearchBox")
             'Caret
             regkey = Registry.CurrentUser.OpenSubKey("Software\Policies\Microsoft\Internet Explorer\CaretBrowsing", True)
-            iexplore(10) = regkey.GetValue("EnableOnStartup")
+            tweaks(10) = regkey.GetValue("EnableOnStartup")
             regkey = Registry.CurrentUser.OpenSubKey("Software\Policies\Microsoft\Internet Explorer\BrowserEmulation", True)
-            iexplore(11) = regkey.GetValue("DisableSiteListEditing")
+            tweaks(11) = regkey.GetValue("DisableSiteListEditing")
 
-            If iexplore(1) = 1 Then
+            If tweaks(1) = 1 Then
                 bt1.CheckState = CheckState.Checked
             Else
                 bt1.CheckState = CheckState.Unchecked
@@ -403,49 +403,49 @@ Partial Public Class Form1
             ' A missing Enabled value reads as 0 and checks bt2, while a missing LinksBar key
             ' unchecks it in the Catch. Every box tested against 0 has the same split between a
             ' missing value and a missing key.
-            If iexplore(2) = 0 Then
+            If tweaks(2) = 0 Then
                 bt2.CheckState = CheckState.Checked
             Else
                 bt2.CheckState = CheckState.Unchecked
             End If
-            If iexplore(3) = 1 Then
+            If tweaks(3) = 1 Then
                 bt3.CheckState = CheckState.Checked
             Else
                 bt3.CheckState = CheckState.Unchecked
             End If
-            If iexplore(4) = 0 Then
+            If tweaks(4) = 0 Then
                 bt4.CheckState = CheckState.Checked
             Else
                 bt4.CheckState = CheckState.Unchecked
             End If
-            If iexplore(5) = 1 Then
+            If tweaks(5) = 1 Then
                 bt5.CheckState = CheckState.Checked
             Else
                 bt5.CheckState = CheckState.Unchecked
             End If
             ' bt6 is checked only when NoNavBar and NoCommandBar are both 1. The a2 box below
             ' reads the same NoNavBar value on its own.
-            If (iexplore(6) = 1 And iexplore(7) = 1) Then
+            If (tweaks(6) = 1 And tweaks(7) = 1) Then
                 bt6.CheckState = CheckState.Checked
             Else
                 bt6.CheckState = CheckState.Unchecked
             End If
-            If iexplore(8) = 1 Then
+            If tweaks(8) = 1 Then
                 bt7.CheckState = CheckState.Checked
             Else
                 bt7.CheckState = CheckState.Unchecked
             End If
-            If iexplore(9) = 1 Then
+            If tweaks(9) = 1 Then
                 bt8.CheckState = CheckState.Checked
             Else
                 bt8.CheckState = CheckState.Unchecked
             End If
-            If iexplore(10) = 1 Then
+            If tweaks(10) = 1 Then
                 bt9.CheckState = CheckState.Checked
             Else
                 bt9.CheckState = CheckState.Unchecked
             End If
-            If iexplore(11) = 1 Then
+            If tweaks(11) = 1 Then
                 bt10.CheckState = CheckState.Checked
             Else
                 bt10.CheckState = CheckState.Unchecked
@@ -463,33 +463,33 @@ Partial Public Class Form1
             bt10.CheckState = CheckState.Unchecked
         End Try
 
-        'Toolbar Tab
+        'Advanced Tab
         Try
             regkey = Registry.CurrentUser.OpenSubKey("Software\Policies\Microsoft\Internet Explorer\CommandBar", True)
-            tbsettings(1) = regkey.GetValue("ShowCompatibilityViewButton")
+            advanced(1) = regkey.GetValue("ShowCompatibilityViewButton")
             regkey = Registry.CurrentUser.OpenSubKey("Software\Policies\Microsoft\Internet Explorer\Toolbars\Restrictions", True)
-            tbsettings(2) = regkey.GetValue("NoNavBar")
+            advanced(2) = regkey.GetValue("NoNavBar")
             regkey = Registry.CurrentUser.OpenSubKey("Software\Policies\Microsoft\Internet Explorer\Activities", True)
-            tbsettings(3) = regkey.GetValue("NoActivities")
+            advanced(3) = regkey.GetValue("NoActivities")
             regkey = Registry.CurrentUser.OpenSubKey("Software\Policies\Microsoft\Internet Explorer\Control Panel", True)
-            tbsettings(5) = regkey.GetValue("Proxy")
+            advanced(5) = regkey.GetValue("Proxy")
 
-            If tbsettings(1) = 0 Then
+            If advanced(1) = 0 Then
                 a1.CheckState = CheckState.Checked
             Else
                 a1.CheckState = CheckState.Unchecked
             End If
-            If tbsettings(2) = 1 Then
+            If advanced(2) = 1 Then
                 a2.CheckState = CheckState.Checked
             Else
                 a2.CheckState = CheckState.Unchecked
             End If
-            If tbsettings(3) = 1 Then
+            If advanced(3) = 1 Then
                 a3.CheckState = CheckState.Checked
             Else
                 a3.CheckState = CheckState.Unchecked
             End If
-            If tbsettings(5) = 1 Then
+            If advanced(5) = 1 Then
                 a5.CheckState = CheckState.Checked
             Else
                 a5.CheckState = CheckState.Unchecked
@@ -563,65 +563,65 @@ Partial Public Class Form1
             sec.Text = "Hide"
         End Try
 
-        'Advanced Tab
+        'Toolbars Tab
         Try
             regkey = Registry.CurrentUser.OpenSubKey("Software\Policies\Microsoft\Internet Explorer\IEDevTools", True)
-            advanced(1) = regkey.GetValue("Disabled")
+            toolbars(1) = regkey.GetValue("Disabled")
             regkey = Registry.CurrentUser.OpenSubKey("Software\Policies\Microsoft\Internet Explorer\CommandBar", True)
-            advanced(2) = regkey.GetValue("CommandBarEnabled")
+            toolbars(2) = regkey.GetValue("CommandBarEnabled")
             regkey = Registry.CurrentUser.OpenSubKey("Software\Policies\Microsoft\Internet Explorer\Main", True)
-            advanced(3) = regkey.GetValue("StatusBarWeb")
+            toolbars(3) = regkey.GetValue("StatusBarWeb")
             'Advanced button
             regkey = Registry.CurrentUser.OpenSubKey("Software\Policies\Microsoft\Internet Explorer\Toolbar", True)
-            advanced(4) = regkey.GetValue("Locked")
+            toolbars(4) = regkey.GetValue("Locked")
             ' These two values come from the Explorer policies key under Software\Microsoft, not
             ' from Software\Policies like the rest of this group.
             regkey = Registry.CurrentUser.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Policies\Explorer", True)
-            advanced(5) = regkey.GetValue("NoBandCustomize")
+            toolbars(5) = regkey.GetValue("NoBandCustomize")
             regkey = Registry.CurrentUser.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Policies\Explorer", True)
-            advanced(6) = regkey.GetValue("NoToolbarCustomize")
+            toolbars(6) = regkey.GetValue("NoToolbarCustomize")
             regkey = Registry.CurrentUser.OpenSubKey("Software\Policies\Microsoft\Internet Explorer\CommandBar", True)
-            advanced(7) = regkey.GetValue("TextOption")
+            toolbars(7) = regkey.GetValue("TextOption")
             regkey = Registry.CurrentUser.OpenSubKey("Software\Policies\Microsoft\Internet Explorer\CommandBar", True)
-            advanced(8) = regkey.GetValue("SmallIcons")
+            toolbars(8) = regkey.GetValue("SmallIcons")
 
 
-            If advanced(1) = 1 Then
+            If toolbars(1) = 1 Then
                 t1.CheckState = CheckState.Checked
             Else
                 t1.CheckState = CheckState.Unchecked
             End If
-            If advanced(2) = 0 Then
+            If toolbars(2) = 0 Then
                 t2.CheckState = CheckState.Checked
             Else
                 t2.CheckState = CheckState.Unchecked
             End If
-            If advanced(3) = 0 Then
+            If toolbars(3) = 0 Then
                 t3.CheckState = CheckState.Checked
             Else
                 t3.CheckState = CheckState.Unchecked
             End If
-            If advanced(4) = 1 Then
+            If toolbars(4) = 1 Then
                 t4.CheckState = CheckState.Checked
             Else
                 t4.CheckState = CheckState.Unchecked
             End If
-            If advanced(5) = 1 Then
+            If toolbars(5) = 1 Then
                 t5.CheckState = CheckState.Checked
             Else
                 t5.CheckState = CheckState.Unchecked
             End If
-            If advanced(6) = 1 Then
+            If toolbars(6) = 1 Then
                 t6.CheckState = CheckState.Checked
             Else
                 t6.CheckState = CheckState.Unchecked
             End If
-            If advanced(7) = 0 Then
+            If toolbars(7) = 0 Then
                 t7.CheckState = CheckState.Checked
             Else
                 t7.CheckState = CheckState.Unchecked
             End If
-            If advanced(8) = 0 Then
+            If toolbars(8) = 0 Then
                 t8.CheckState = CheckState.Checked
             Else
                 t8.CheckState = CheckState.Unchecked
@@ -637,7 +637,7 @@ Partial Public Class Form1
             t8.CheckState = CheckState.Unchecked
         End Try
 
-        'Security Tab
+        'Browser Menus Tab
         Try
             regkey = Registry.CurrentUser.OpenSubKey("Software\Policies\Microsoft\Internet Explorer\Restrictions", True)
             menus(1) = regkey.GetValue("NoBrowserOptions")
@@ -690,7 +690,6 @@ Partial Public Class Form1
             End If
         Catch ex As Exception
             bm1.CheckState = CheckState.Unchecked
-            bm1.CheckState = CheckState.Unchecked
             bm2.CheckState = CheckState.Unchecked
             bm3.CheckState = CheckState.Unchecked
             bm4.CheckState = CheckState.Unchecked
@@ -712,7 +711,6 @@ Partial Public Class Form1
             Else
                 Title.Text = brotitle
             End If
-            Exit Try
         Catch ex As Exception
             Title.Text = "Windows Internet Explorer"
         End Try
@@ -722,9 +720,7 @@ Partial Public Class Form1
             ' This reads the user's own browser setting rather than a policy key. A missing value
             ' sets the text to Nothing, which shows blank, while a missing key shows "Default".
             regkey = Registry.CurrentUser.OpenSubKey("Software\Microsoft\Internet Explorer", True)
-            Dim brodir As String
-            brodir = regkey.GetValue("Download Directory")
-            DownDir.Text = brodir
+            DownDir.Text = regkey.GetValue("Download Directory")
             regkey.Close()
         Catch ex As Exception
             DownDir.Text = "Default"
