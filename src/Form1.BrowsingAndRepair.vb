@@ -3,10 +3,6 @@ Imports Microsoft.Win32
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-#Region " Fields "
-
-#End Region
-
 #Region " Browsing "
     ''' <summary>
     ''' Applies each checkbox to the per-user Internet Explorer policy key. A checked box writes a

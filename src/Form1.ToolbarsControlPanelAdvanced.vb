@@ -2,8 +2,8 @@ Imports Microsoft.Win32
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-    'Advanced Tweaks
-#Region "Advanced Tweaks"
+    'Toolbars
+#Region "Toolbars"
     ''' <summary>
     ''' Every box is written whether it is checked or not. Unchecking a box stores the explicit
     ''' default value; it does not remove the policy value or its key.
